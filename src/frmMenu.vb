@@ -1,0 +1,26 @@
+Public Class frmMenu
+
+    ''' <summary>
+    ''' Each handler shows the form's default instance, so a second click reuses the open window;
+    ''' after it is closed, the next click creates a new one.
+    ''' </summary>
+    Private Sub ManutençãoEmUmaÚnicaTabelaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManutençãoEmUmaÚnicaTabelaToolStripMenuItem.Click
+        Form1.Show()
+    End Sub
+
+    Private Sub ExibindoDadosRelacionadosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExibindoDadosRelacionadosToolStripMenuItem.Click
+        Form2.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        FrmCrud.Show()
+    End Sub
+
+    Private Sub mnuSair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSair.Click
+        Me.Close()
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        frmMestreDetalhes.Show()
+    End Sub
+End Class
