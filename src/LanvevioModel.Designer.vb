@@ -1,3 +1,9 @@
+<Assembly: Global.System.Data.Objects.DataClasses.EdmSchemaAttribute()>
+<Assembly: Global.System.Data.Objects.DataClasses.EdmRelationshipAttribute("LanvevioModel", "FK_Produtos_Categorias", "Categorias", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Categoria), "Produtos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Produto))>
+<Assembly: Global.System.Data.Objects.DataClasses.EdmRelationshipAttribute("LanvevioModel", "FK_Pedidos_Clientes", "Clientes", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Cliente), "Pedidos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Pedido))>
+<Assembly: Global.System.Data.Objects.DataClasses.EdmRelationshipAttribute("LanvevioModel", "FK_itensPedidos_Pedidos", "Pedidos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Pedido), "itensPedidos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(itensPedido))>
+<Assembly: Global.System.Data.Objects.DataClasses.EdmRelationshipAttribute("LanvevioModel", "FK_itensPedidos_Produtos", "Produtos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Produto), "itensPedidos", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(itensPedido))>
+
 '''<summary>
 '''No Metadata Documentation available.
 '''</summary>

@@ -11,6 +11,7 @@ Public NotInheritable Class EFNpgsqlServices
         For Each p In commandTree.Parameters
             command.Parameters.Add(New NpgsqlParameter(p.Key, EFNpgsqlManifest.DbTypeOf(p.Value)))
         Next
+        IO.File.AppendAllText("/tmp/sql.log", commandTree.ToString() & vbLf & command.CommandText & vbLf & vbLf) 'DEBUG
         Return CreateCommandDefinition(command)
     End Function
 
@@ -31,7 +32,7 @@ Public NotInheritable Class EFNpgsqlManifest
         "<Type Name=""int4"" PrimitiveTypeKind=""Int32"" /><Type Name=""bool"" PrimitiveTypeKind=""Boolean"" />" &
         "<Type Name=""numeric"" PrimitiveTypeKind=""Decimal""><FacetDescriptions><Precision Minimum=""1"" Maximum=""38"" DefaultValue=""18"" Constant=""false"" /><Scale Minimum=""0"" Maximum=""38"" DefaultValue=""2"" Constant=""false"" /></FacetDescriptions></Type>" &
         "<Type Name=""varchar"" PrimitiveTypeKind=""String""><FacetDescriptions><MaxLength Minimum=""1"" Maximum=""10485760"" DefaultValue=""10485760"" Constant=""false"" /><Unicode DefaultValue=""true"" Constant=""true"" /><FixedLength DefaultValue=""false"" Constant=""true"" /></FacetDescriptions></Type>" &
-        "<Type Name=""timestamp"" PrimitiveTypeKind=""DateTime"" />" &
+        "<Type Name=""timestamp"" PrimitiveTypeKind=""DateTime""><FacetDescriptions><Precision Minimum=""0"" Maximum=""6"" DefaultValue=""6"" Constant=""false"" /></FacetDescriptions></Type>" &
         "<Type Name=""bytea"" PrimitiveTypeKind=""Binary""><FacetDescriptions><MaxLength Minimum=""1"" Maximum=""1073741823"" DefaultValue=""1073741823"" Constant=""false"" /><FixedLength DefaultValue=""false"" Constant=""true"" /></FacetDescriptions></Type>" &
         "</Types></ProviderManifest>"
 

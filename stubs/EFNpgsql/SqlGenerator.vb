@@ -53,23 +53,20 @@ Friend NotInheritable Class SqlGenerator
     ' A whole SELECT for a relational expression.
     Private Function Query(e As DbExpression) As String
         Dim where As New List(Of String), order As String = Nothing
-        Dim projection = "*"
-        Dim binding As DbExpressionBinding
         Select Case e.ExpressionKind
             Case DbExpressionKind.Project
+                ' The FROM first: it names the variables that the projection reads.
                 Dim project = CType(e, DbProjectExpression)
-                binding = project.Input
-                projection = If(TypeOf project.Projection Is DbNewInstanceExpression, Columns(CType(project.Projection, DbNewInstanceExpression)), Sql(project.Projection) & ".*")
+                Dim items = From(project.Input.Expression, project.Input.VariableName, where, order)
+                Dim projection = If(TypeOf project.Projection Is DbNewInstanceExpression, Columns(CType(project.Projection, DbNewInstanceExpression)), Sql(project.Projection) & ".*")
+                Return "SELECT " & projection & " FROM " & items & Clauses(where, order)
             Case DbExpressionKind.Filter, DbExpressionKind.Sort
                 Dim items = From(e, "", where, order)
                 Return "SELECT * FROM " & items & Clauses(where, order)
             Case DbExpressionKind.Scan
                 Return "SELECT * FROM " & Table(CType(e, DbScanExpression))
-            Case Else
-                Throw New NotSupportedException(e.ExpressionKind.ToString())
         End Select
-        Dim inputItems = From(binding.Expression, binding.VariableName, where, order)
-        Return "SELECT " & projection & " FROM " & inputItems & Clauses(where, order)
+        Throw New NotSupportedException(e.ExpressionKind.ToString())
     End Function
 
     Private Shared Function Clauses(where As List(Of String), order As String) As String
@@ -105,15 +102,15 @@ Friend NotInheritable Class SqlGenerator
             Case DbExpressionKind.InnerJoin, DbExpressionKind.LeftOuterJoin, DbExpressionKind.FullOuterJoin
                 Dim join = CType(e, DbJoinExpression)
                 joinVariables.Add(variable)
-                Return Item(join.Left.Expression, join.Left.VariableName) &
+                Return "(" & Item(join.Left.Expression, join.Left.VariableName) &
                     If(e.ExpressionKind = DbExpressionKind.InnerJoin, " INNER JOIN ", If(e.ExpressionKind = DbExpressionKind.LeftOuterJoin, " LEFT OUTER JOIN ", " FULL OUTER JOIN ")) &
-                    Item(join.Right.Expression, join.Right.VariableName) & " ON " & Sql(join.JoinCondition)
+                    Item(join.Right.Expression, join.Right.VariableName) & " ON " & Sql(join.JoinCondition) & ")"
             Case DbExpressionKind.CrossApply, DbExpressionKind.OuterApply
                 Dim apply = CType(e, DbApplyExpression)
                 joinVariables.Add(variable)
-                Return Item(apply.Input.Expression, apply.Input.VariableName) &
+                Return "(" & Item(apply.Input.Expression, apply.Input.VariableName) &
                     If(e.ExpressionKind = DbExpressionKind.CrossApply, " INNER JOIN LATERAL (", " LEFT OUTER JOIN LATERAL (") &
-                    Query(apply.Apply.Expression) & ") AS " & Quote(apply.Apply.VariableName) & " ON TRUE"
+                    Query(apply.Apply.Expression) & ") AS " & Quote(apply.Apply.VariableName) & " ON TRUE)"
             Case Else
                 Return "(" & Query(e) & ") AS " & Quote(variable)
         End Select
@@ -145,8 +142,7 @@ Friend NotInheritable Class SqlGenerator
         Select Case e.ExpressionKind
             Case DbExpressionKind.Property
                 Dim p = CType(e, DbPropertyExpression)
-                If p.Instance.ExpressionKind = DbExpressionKind.VariableReference AndAlso
-                   joinVariables.Contains(Name(CType(p.Instance, DbVariableReferenceExpression).VariableName)) Then Return Quote(p.Property.Name)
+                If IsJoined(p.Instance) Then Return Quote(p.Property.Name)
                 Return Sql(p.Instance) & "." & Quote(p.Property.Name)
             Case DbExpressionKind.VariableReference
                 Return Quote(Name(CType(e, DbVariableReferenceExpression).VariableName))
@@ -176,6 +172,13 @@ Friend NotInheritable Class SqlGenerator
                 Return "CAST(" & Sql(CType(e, DbCastExpression).Argument) & " AS " & manifest.GetStoreType(e.ResultType).EdmType.Name & ")"
         End Select
         Throw New NotSupportedException(e.ExpressionKind.ToString())
+    End Function
+
+    ' Whether an expression names a join's row, whose properties are the FROM items joined.
+    Private Function IsJoined(e As DbExpression) As Boolean
+        If e.ExpressionKind = DbExpressionKind.VariableReference Then Return joinVariables.Contains(Name(CType(e, DbVariableReferenceExpression).VariableName))
+        Return e.ExpressionKind = DbExpressionKind.Property AndAlso joinVariables.Contains(CType(e, DbPropertyExpression).Property.Name) AndAlso
+            IsJoined(CType(e, DbPropertyExpression).Instance)
     End Function
 
     Private Function Binary(e As DbExpression, op As String) As String
