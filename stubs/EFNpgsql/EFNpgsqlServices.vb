@@ -11,7 +11,6 @@ Public NotInheritable Class EFNpgsqlServices
         For Each p In commandTree.Parameters
             command.Parameters.Add(New NpgsqlParameter(p.Key, EFNpgsqlManifest.DbTypeOf(p.Value)))
         Next
-        IO.File.AppendAllText("/tmp/sql.log", commandTree.ToString() & vbLf & command.CommandText & vbLf & vbLf) 'DEBUG
         Return CreateCommandDefinition(command)
     End Function
 
