@@ -8,14 +8,12 @@ Public Class MestreDetalhesTests
             Dim salvar = Controle(Of Button)(form, "btnSalvar")
             Using contexto As New LanvevioEntities
                 Dim esperadas = contexto.Categorias.Include("Produtos").ToList()
-                Dim ids = categorias.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("categoriaid").Value))
-                Assert.Equal(esperadas.Select(Function(c) c.categoriaid).OrderBy(Function(i) i), ids.OrderBy(Function(i) i))
+                Assert.Equal(esperadas.Select(Function(c) c.categoriaid).OrderBy(Function(i) i), Ids(categorias, "categoriaid"))
                 For Each linha In {0, 1}
                     categorias.CurrentCell = categorias.Rows(linha).Cells("nome")
                     Application.DoEvents()
                     Dim categoria = esperadas.Single(Function(c) c.categoriaid = CInt(categorias.Rows(linha).Cells("categoriaid").Value))
-                    Dim mostrados = produtos.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells("produtoid").Value))
-                    Assert.Equal(categoria.Produtos.Select(Function(p) p.produtoid).OrderBy(Function(i) i), mostrados.OrderBy(Function(i) i))
+                    Assert.Equal(categoria.Produtos.Select(Function(p) p.produtoid).OrderBy(Function(i) i), Ids(produtos, "produtoid"))
                     Assert.False(produtos.Columns("Categorias").Visible OrElse produtos.Columns("itensPedidos").Visible)
                 Next
             End Using

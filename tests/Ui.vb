@@ -13,6 +13,11 @@ Module Ui
         Return CType(form.Controls.Find(nome, True).Single(), T)
     End Function
 
+    ' The ids in a grid's column, in order, without the new row.
+    Function Ids(grade As DataGridView, coluna As String) As List(Of Integer)
+        Return grade.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(coluna).Value)).OrderBy(Function(i) i).ToList()
+    End Function
+
     ' Runs an action that shows a message box, closes the box and returns its text.
     Function Mensagem(acao As Action) As String
         Dim texto As String = Nothing
