@@ -10,10 +10,10 @@ Public Class Form1Tests
                 Assert.Equal(contexto.Categorias.ToList().Select(Function(c) c.categoriaid).OrderBy(Function(i) i), Ids(grade, "categoriaid"))
             End Using
             Assert.False(grade.Columns("Produtos").Visible)
-            ' A new row, as the grid adds it through its data source.
-            Dim nova = CType(lista.AddNew(), Categoria)
+            ' A new row in the grid's list (Mono's BindingSource does not hand EndNew on to it).
+            Dim nova = CType(CType(lista.List, ComponentModel.IBindingList).AddNew(), Categoria)
             nova.nome = "Nova"
-            lista.EndEdit()
+            CType(lista.List, ComponentModel.ICancelAddNew).EndNew(lista.Count - 1)
             Assert.Equal("Alteração salva com sucesso.", Mensagem(AddressOf salvar.PerformClick))
             Dim novaId = nova.categoriaid
             Using contexto As New LanvevioEntities
