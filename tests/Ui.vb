@@ -13,6 +13,14 @@ Module Ui
         Return CType(form.Controls.Find(nome, True).Single(), T)
     End Function
 
+    ' Types into a text box as a user does: the focus comes in and leaves for the next control.
+    Sub Digitar(caixa As TextBox, texto As String)
+        caixa.FindForm().Activate()
+        caixa.Focus()
+        caixa.Text = texto
+        caixa.Parent.SelectNextControl(caixa, True, True, True, True)
+    End Sub
+
     ' The ids in a grid's column, in order, without the new row.
     Function Ids(grade As DataGridView, coluna As String) As List(Of Integer)
         Return grade.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(coluna).Value)).OrderBy(Function(i) i).ToList()
