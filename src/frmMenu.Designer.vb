@@ -26,12 +26,12 @@ Partial Class frmMenu
         Me.mnuEntityFramework = New System.Windows.Forms.ToolStripMenuItem
         Me.ManutençãoEmUmaÚnicaTabelaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExibindoDadosRelacionadosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ManutençãoUmaTabelaCRUDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TratandoRelacionamentoUmParaUmToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TratandoRelacionamentoUmParaMuitosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TratandoRelacionamentoMuitosParaMuitosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSair = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExibirMestreDetalhesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnu.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -46,7 +46,7 @@ Partial Class frmMenu
         '
         'mnuEntityFramework
         '
-        Me.mnuEntityFramework.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ManutençãoEmUmaÚnicaTabelaToolStripMenuItem, Me.ExibindoDadosRelacionadosToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripMenuItem1, Me.TratandoRelacionamentoUmParaUmToolStripMenuItem, Me.TratandoRelacionamentoUmParaMuitosToolStripMenuItem, Me.TratandoRelacionamentoMuitosParaMuitosToolStripMenuItem})
+        Me.mnuEntityFramework.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ManutençãoEmUmaÚnicaTabelaToolStripMenuItem, Me.ExibindoDadosRelacionadosToolStripMenuItem, Me.ExibirMestreDetalhesToolStripMenuItem, Me.ManutençãoUmaTabelaCRUDToolStripMenuItem, Me.TratandoRelacionamentoUmParaUmToolStripMenuItem, Me.TratandoRelacionamentoUmParaMuitosToolStripMenuItem, Me.TratandoRelacionamentoMuitosParaMuitosToolStripMenuItem})
         Me.mnuEntityFramework.Name = "mnuEntityFramework"
         Me.mnuEntityFramework.Size = New System.Drawing.Size(103, 20)
         Me.mnuEntityFramework.Text = "Entity Framework"
@@ -63,11 +63,11 @@ Partial Class frmMenu
         Me.ExibindoDadosRelacionadosToolStripMenuItem.Size = New System.Drawing.Size(298, 22)
         Me.ExibindoDadosRelacionadosToolStripMenuItem.Text = "Exibindo dados relacionados"
         '
-        'ToolStripMenuItem1
+        'ManutençãoUmaTabelaCRUDToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(298, 22)
-        Me.ToolStripMenuItem1.Text = "Manutenção uma tabela - CRUD"
+        Me.ManutençãoUmaTabelaCRUDToolStripMenuItem.Name = "ManutençãoUmaTabelaCRUDToolStripMenuItem"
+        Me.ManutençãoUmaTabelaCRUDToolStripMenuItem.Size = New System.Drawing.Size(298, 22)
+        Me.ManutençãoUmaTabelaCRUDToolStripMenuItem.Text = "Manutenção uma tabela - CRUD"
         '
         'TratandoRelacionamentoUmParaUmToolStripMenuItem
         '
@@ -93,11 +93,11 @@ Partial Class frmMenu
         Me.mnuSair.Size = New System.Drawing.Size(37, 20)
         Me.mnuSair.Text = "Sair"
         '
-        'ToolStripMenuItem2
+        'ExibirMestreDetalhesToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(298, 22)
-        Me.ToolStripMenuItem2.Text = "Exibir Mestre Detalhes"
+        Me.ExibirMestreDetalhesToolStripMenuItem.Name = "ExibirMestreDetalhesToolStripMenuItem"
+        Me.ExibirMestreDetalhesToolStripMenuItem.Size = New System.Drawing.Size(298, 22)
+        Me.ExibirMestreDetalhesToolStripMenuItem.Text = "Exibir Mestre Detalhes"
         '
         'frmMenu
         '
@@ -125,6 +125,6 @@ Partial Class frmMenu
     Friend WithEvents TratandoRelacionamentoUmParaMuitosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TratandoRelacionamentoMuitosParaMuitosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSair As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ManutençãoUmaTabelaCRUDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExibirMestreDetalhesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

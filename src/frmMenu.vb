@@ -12,7 +12,7 @@ Public Class frmMenu
         Form2.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ManutençãoUmaTabelaCRUDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManutençãoUmaTabelaCRUDToolStripMenuItem.Click
         FrmCrud.Show()
     End Sub
 
@@ -20,7 +20,7 @@ Public Class frmMenu
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ExibirMestreDetalhesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExibirMestreDetalhesToolStripMenuItem.Click
         frmMestreDetalhes.Show()
     End Sub
 End Class

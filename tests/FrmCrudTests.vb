@@ -1,7 +1,7 @@
 Public Class FrmCrudTests
     <Fact>
     Public Sub NavegaIncluiAlteraEExcluiClientes()
-        Dim form = AbrirPeloMenu(Of FrmCrud)("ToolStripMenuItem1")
+        Dim form = AbrirPeloMenu(Of FrmCrud)("ManutençãoUmaTabelaCRUDToolStripMenuItem")
         Try
             Dim nome = Controle(Of TextBox)(form, "txtNome")
             Dim email = Controle(Of TextBox)(form, "txtEmail")

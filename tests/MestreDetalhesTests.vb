@@ -1,7 +1,7 @@
 Public Class MestreDetalhesTests
     <Fact>
     Public Sub DetalheSegueMestreESalva()
-        Dim form = AbrirPeloMenu(Of frmMestreDetalhes)("ToolStripMenuItem2")
+        Dim form = AbrirPeloMenu(Of frmMestreDetalhes)("ExibirMestreDetalhesToolStripMenuItem")
         Try
             Dim categorias = Controle(Of DataGridView)(form, "gdvCategoria")
             Dim produtos = Controle(Of DataGridView)(form, "gdvProdutos")
